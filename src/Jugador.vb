@@ -14,7 +14,7 @@ Friend Class Jugador
         Try
             ' This runs inside the same Try as the list load, so a missing icon file skips the
             ' Catch path and leaves the player list empty.
-            Image2.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\ma_smile 004.ico")
+            Image2.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/ma_smile 004.ico")
 
             ' COLOCO LA PROPAGANDA WEB
             WebPropaganda.Navigate("http://www.telterix.example/propaganda2.htm")
@@ -78,6 +78,7 @@ Friend Class Jugador
 
                 Row = TTabla.Rows(0)
                 Row.Delete()
+                BDTabla.Update(TTabla)
 
                 ' Build this text before RemoveAt, because ListaJugadores.Text follows the current
                 ' selection.
@@ -145,7 +146,7 @@ Friend Class Jugador
                 ' Int(Rnd() * 10) gives 0 to 9, and halving gives 0 to 4.5. CShort rounds halves
                 ' to even, so only nat0 to nat4 are used. Example: Rnd 0.73 gives 7, then 3.5,
                 ' which rounds to nat4.jpg.
-                PokerTec.FotoImagen.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\nat" & CShort(Int(Rnd() * 10!) * 5! / 10!) & ".jpg")
+                PokerTec.FotoImagen.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/nat" & CShort(Int(Rnd() * 10!) * 5! / 10!) & ".jpg")
 
                 PokerTec.TexPuntaje_TextChanged(PokerTec.TexPuntaje, New System.EventArgs())
                 Me.Close()

@@ -98,6 +98,61 @@ Partial Friend Class PokerTec
         BtnCartas.Enabled = False
         BtnServido.Enabled = False
     End Sub
+
+    Private Sub SubOrdenar()
+        Dim Posicion, Fila As Short
+        ' Insertion sort of ValorCarta(1 to 5) into CartasOrdenadas, lowest first: column 1 the
+        ' value, column 2 the 1-based slot the card sits in. Equal values keep their slot order.
+        For Posicion = 1 To 5
+            Fila = Posicion
+            Do While Fila > 1 AndAlso CartasOrdenadas(Fila - 1, 1) > ValorCarta(Posicion)
+                CartasOrdenadas(Fila, 1) = CartasOrdenadas(Fila - 1, 1)
+                CartasOrdenadas(Fila, 2) = CartasOrdenadas(Fila - 1, 2)
+                Fila = Fila - 1
+            Loop
+            CartasOrdenadas(Fila, 1) = ValorCarta(Posicion)
+            CartasOrdenadas(Fila, 2) = Posicion
+        Next
+    End Sub
+
+    Private Sub SubSonidoMovimientoCarta()
+        If MenuCartaSonidoSi.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "/Sonidos/Carta.wav")
+    End Sub
+
+    Private Sub SubColocarGrafico(ByVal Nombre As String)
+        ' The PC's reaction to the hand: Ganar, Perder or Golpe.
+        ImagenJugadorPC.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Graficos/" & Nombre & ".jpg")
+    End Sub
+
+    Private Function FnPuntaje() As Single
+        ' The score is the credit times the hands played in this game.
+        Return CSng(TexCredito.Text) * GlbCantidadJugadas
+    End Function
+
+    Private Function FnCreditoInicial() As Single
+        If MenuCredito120.Checked Then Return 120
+        If MenuCredito180.Checked Then Return 180
+        Return 80
+    End Function
+
+    Private Sub SubColocarFondo(ByVal Imagen As System.Drawing.Image)
+        Me.BackgroundImage = Imagen
+        frmJugador.BackgroundImage = Imagen
+        frmMensaje.BackgroundImage = Imagen
+        frmPregunta.BackgroundImage = Imagen
+        frmPuntaje.BackgroundImage = Imagen
+    End Sub
+
+    Private Sub SubGuardarFondo(ByVal Opcion As Byte)
+        ' Options 1 to 3 are the three images of the Pantalla menu and 4 is none.
+        Try
+            SubAbrirTablaBD("SELECT * FROM Configuracion")
+            TTabla.Rows(0).Item("Fondo") = Opcion
+            BDTabla.Update(TTabla) : TTabla.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TelteRix PokerTec 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
 #End Region
 
 End Class
