@@ -157,11 +157,7 @@ Partial Friend Class PokerTec
         Me.Cursor = Cursors.WaitCursor
         MenuImagenFondo1.Checked = False : MenuImagenFondo2.Checked = False
         MenuImagenFondo3.Checked = False : MenuSinImagenFondo.Checked = True
-        Me.BackgroundImage = Nothing
-        frmJugador.BackgroundImage = Nothing
-        frmMensaje.BackgroundImage = Nothing
-        frmPregunta.BackgroundImage = Nothing
-        frmPuntaje.BackgroundImage = Nothing
+        SubColocarFondo(Nothing)
         ' Option 4 is the value saved here when no background image is chosen.
         SubGuardarFondo(4)
         Me.Cursor = Cursors.Default
