@@ -11,9 +11,7 @@ Partial Friend Class PokerTec
         Do
             BooCartaExistente = False
             Do
-                ' The quotient is rounded when stored in a Byte, so several results of Int(Rnd() *
-                ' 100) land on the same card index.
-                Cartas(NumeroCartaRepartida) = Int(Rnd() * 100) / 1.8679245283018868
+                Cartas(NumeroCartaRepartida) = Int(Rnd() * 54)
             Loop Until Not (ValoresCartas(Cartas(NumeroCartaRepartida)) = 15 And MenuBaraja1.Checked)
             ' Only earlier positions are compared; on the first card the loop runs zero times, and
             ' any repeat forces a fresh draw.
