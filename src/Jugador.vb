@@ -186,7 +186,7 @@ Friend Class Jugador
     End Sub
 
     Private Sub BtnTTVolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTTVolver.Click
-        Dim Segundo As Integer
+        Dim Segundo As Integer = TimeOfDay.Second
         Dim Hora As Date
 
         ' With the flag cleared, MouseMove never expands the banner again until something sets it
@@ -206,7 +206,7 @@ Friend Class Jugador
 
         Do
             Hora = TimeOfDay
-        Loop While Hora.Second - Segundo < 1
+        Loop While Hora.Second = Segundo
     End Sub
 
 End Class

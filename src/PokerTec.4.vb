@@ -119,6 +119,7 @@ Partial Friend Class PokerTec
 
     Private Sub SubColocarGrafico(ByVal Nombre As String)
         ' The PC's reaction to the hand: Ganar, Perder or Golpe.
+        If ImagenJugadorPC.Image IsNot Nothing Then ImagenJugadorPC.Image.Dispose()
         ImagenJugadorPC.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Graficos/" & Nombre & ".jpg")
     End Sub
 

@@ -42,6 +42,7 @@ Partial Friend Class PokerTec
         If CartaConFondo = False Then
             For Posicion = 0 To 4
                 CheckRetener(Posicion).Checked = False : CheckRetener(Posicion).ForeColor = Color.Lime
+                If Carta(Posicion).Image IsNot Nothing Then Carta(Posicion).Image.Dispose()
                 Carta(Posicion).Image = Nothing
             Next
             For Each Etiqueta As Control In DisJuego.Controls
@@ -82,6 +83,7 @@ Partial Friend Class PokerTec
                 ' Held cards keep their image, value and suit from the first deal.
                 If CheckRetener(postatria).Checked = False Then
                     SubGenerarCartas()
+                    Carta(postatria).Image.Dispose()
                     Carta(postatria).Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Cartas/" & Cartas(NumeroCartaRepartida) & ".jpg")
                     ValorCarta(postatria + 1) = ValoresCartas(Cartas(NumeroCartaRepartida))
                     PaloCarta(postatria + 1) = ValoresPalo(Cartas(NumeroCartaRepartida))
@@ -256,7 +258,7 @@ Partial Friend Class PokerTec
 
     End Sub
     Private Sub BtnTTVolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTTVolver.Click
-        Dim segundos As Integer
+        Dim segundos As Integer = TimeOfDay.Second
         ' Clearing GlbPublicidad stops the mouse-move handler from enlarging the banner again
         ' until Temporizador ticks and sets it back.
         GlbPublicidad = False
@@ -266,7 +268,7 @@ Partial Friend Class PokerTec
         WebPropaganda.Height = 64 : BtnTTVolver.Visible = False : TexURL.Visible = False
         BtnJugador.Visible = True : TexEstado.Visible = True : EtqEstado.Visible = True
         FotoImagen.Visible = True
-        Do : Loop Until (TimeOfDay.Second - segundos) >= 1
+        Do : Loop Until TimeOfDay.Second <> segundos
     End Sub
     Private Sub Temporizador_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Temporizador.Tick
         GlbPublicidad = True : Temporizador.Enabled = False
