@@ -69,10 +69,11 @@ Public Class PokerTecTest
     Sub CadaCartaSaleTanAMenudoComoLasDemas()
         EnElPrograma(Sub(Ventana)
                          Dim Veces(53) As Integer
+                         Dim Cartas As Byte() = Campo("Cartas").GetValue(Ventana)
                          For Vez = 1 To 52000
                              Campo("NumeroCartaRepartida").SetValue(Ventana, 0)
                              Ventana.SubGenerarCartas()
-                             Veces(CType(Campo("Cartas").GetValue(Ventana), Byte())(1)) += 1
+                             Veces(Cartas(1)) += 1
                          Next
                          ' Without the joker the 52 cards come up about 1000 times each.
                          Assert.All(Veces.Take(52), Sub(n) Assert.InRange(n, 800, 1200))
