@@ -56,20 +56,20 @@ Partial Friend Class PokerTec
         BtnCartas.Enabled = True : BtnDevolver.Enabled = True : MenuFin.Enabled = True
     End Sub
     Private Sub BtnCartas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCartas.Click
-        Dim postatria As Byte
+        Dim Posicion As Byte
         BtnCartas.Enabled = False
         ' An enabled BtnApostar means this is the first deal of the hand. Otherwise this press is
         ' the single redraw.
         If BtnApostar.Enabled = True Then
             GlbCantidadJugadas = GlbCantidadJugadas + 1
             'Genera Nuevas Cartas
-            For postatria = 0 To 4
+            For Posicion = 0 To 4
                 SubGenerarCartas()
-                Carta(postatria).Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Cartas/" & Cartas(NumeroCartaRepartida) & ".jpg")
+                Carta(Posicion).Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Cartas/" & Cartas(NumeroCartaRepartida) & ".jpg")
                 ' ValorCarta and PaloCarta use slots 1 to 5, while Carta and CheckRetener start at
                 ' 0. For example, picture 0 fills slot 1.
-                ValorCarta(postatria + 1) = ValoresCartas(Cartas(NumeroCartaRepartida))
-                PaloCarta(postatria + 1) = ValoresPalo(Cartas(NumeroCartaRepartida))
+                ValorCarta(Posicion + 1) = ValoresCartas(Cartas(NumeroCartaRepartida))
+                PaloCarta(Posicion + 1) = ValoresPalo(Cartas(NumeroCartaRepartida))
             Next
             CartaConFondo = False
             If MenuPrediccion1.Checked = True Then SubCalculoJugadas()
@@ -79,14 +79,14 @@ Partial Friend Class PokerTec
         Else
             'Genera Nuevas Cartas, sólo las que no están retenidas
             BtnServido.Enabled = False
-            For postatria = 0 To 4
+            For Posicion = 0 To 4
                 ' Held cards keep their image, value and suit from the first deal.
-                If CheckRetener(postatria).Checked = False Then
+                If CheckRetener(Posicion).Checked = False Then
                     SubGenerarCartas()
-                    Carta(postatria).Image.Dispose()
-                    Carta(postatria).Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Cartas/" & Cartas(NumeroCartaRepartida) & ".jpg")
-                    ValorCarta(postatria + 1) = ValoresCartas(Cartas(NumeroCartaRepartida))
-                    PaloCarta(postatria + 1) = ValoresPalo(Cartas(NumeroCartaRepartida))
+                    Carta(Posicion).Image.Dispose()
+                    Carta(Posicion).Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Cartas/" & Cartas(NumeroCartaRepartida) & ".jpg")
+                    ValorCarta(Posicion + 1) = ValoresCartas(Cartas(NumeroCartaRepartida))
+                    PaloCarta(Posicion + 1) = ValoresPalo(Cartas(NumeroCartaRepartida))
                 End If
             Next
             SubFinJugada()
