@@ -66,7 +66,6 @@ Friend Class Jugador
     Private Sub BtnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEliminar.Click
         Dim Row As DataRow
         Dim Mensaje As String
-        Dim Tipo As String
 
         Try
             Mensaje = "¿Deseas eliminar los datos del jugador " + Chr(34) + ListaJugadores.Text + Chr(34) + "?"
@@ -83,8 +82,7 @@ Friend Class Jugador
                 ' Build this text before RemoveAt, because ListaJugadores.Text follows the current
                 ' selection.
                 Mensaje = "Los datos del Jugador " + Chr(34) + ListaJugadores.Text + Chr(34) + " han sido eliminados."
-                Tipo = "I"
-                SubLlamarMensaje(Mensaje, Tipo)
+                SubLlamarMensaje(Mensaje, "I")
 
                 ListaJugadores.Items.RemoveAt(ListaJugadores.SelectedIndex)
                 BtnEliminar.Enabled = False
@@ -103,13 +101,11 @@ Friend Class Jugador
     Private Sub BtnRegistrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRegistrar.Click
         Dim Row As DataRow
         Dim Mensaje As String
-        Dim Tipo As String
 
         Try
             If TexNuevoJugador.Text = "" Then
                 Mensaje = "Falta que ingreses tu " + Chr(34) + "nombre de jugador" + Chr(34) + " en la caja " + Chr(34) + "Nuevo Jugador" + Chr(34) + ", si no está en la lista de jugadores. Recordá que tu nombre solo debe ser usado por vos."
-                Tipo = "C"
-                SubLlamarMensaje(Mensaje, Tipo)
+                SubLlamarMensaje(Mensaje, "C")
             Else
                 SubAbrirTablaBD("SELECT * FROM Jugador")
 
@@ -134,13 +130,11 @@ Friend Class Jugador
 
     Private Sub BtnJugar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnJugar.Click
         Dim Mensaje As String
-        Dim Tipo As String
 
         Try
             If TexSeleccionJugador.Text = "" Then
                 Mensaje = "Selecciona tu " + Chr(34) + "nombre de jugador" + Chr(34) + " de la lista."
-                Tipo = "C"
-                SubLlamarMensaje(Mensaje, Tipo)
+                SubLlamarMensaje(Mensaje, "C")
             Else
                 PokerTec.DisTapar.Visible = False
                 ' Int(Rnd() * 10) gives 0 to 9, and halving gives 0 to 4.5. CShort rounds halves
@@ -187,7 +181,6 @@ Friend Class Jugador
 
     Private Sub BtnTTVolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTTVolver.Click
         Dim Segundo As Integer = TimeOfDay.Second
-        Dim Hora As Date
 
         ' With the flag cleared, MouseMove never expands the banner again until something sets it
         ' back.
@@ -205,8 +198,7 @@ Friend Class Jugador
         ListaJugadores.Visible = True
 
         Do
-            Hora = TimeOfDay
-        Loop While Hora.Second = Segundo
+        Loop While TimeOfDay.Second = Segundo
     End Sub
 
 End Class
